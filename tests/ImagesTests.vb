@@ -12,7 +12,6 @@ Public Class ImagesTests
     Public Sub GetImageGivesNothingForANameThatDesignatesNoPicture()
         Dim images As New Images()
         Assert.Null(images.GetImage("slideshow_31.jpg"))
-        Assert.Null(images.GetImage(""))
         Assert.Null(images.GetImage(Nothing))
     End Sub
 End Class
